@@ -20,10 +20,15 @@ Public Class TestesGuiche
         Return t
     End Function
 
+    ' Levanta o evento da caixa pelo seu método On... protegido, como o Windows Forms faz.
+    Private Shared Sub Dispara(txt As TextBox, metodo As String, e As EventArgs)
+        GetType(Control).GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(txt, {e})
+    End Sub
+
     ' Passa a tecla pelo KeyPress da caixa; True quando ela é recusada.
     Private Shared Function Recusa(txt As TextBox, c As Char) As Boolean
         Dim e As New KeyPressEventArgs(c)
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(txt, {e})
+        Dispara(txt, "OnKeyPress", e)
         Return e.Handled
     End Function
 
@@ -95,7 +100,7 @@ Public Class TestesGuiche
         Assert.False(Recusa(f.txtPortTcp, "5"c))
 
         f.txtPortTcp.Text = " "
-        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtPortTcp, {EventArgs.Empty})
+        Dispara(f.txtPortTcp, "OnLostFocus", EventArgs.Empty)
         Assert.Equal("8000", f.txtPortTcp.Text)
         f.Close()
     End Sub
