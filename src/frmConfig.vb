@@ -42,7 +42,7 @@ Public Class frmConfig
         ' unselected.
         iGuiche = CInt(cbGuiche.SelectedIndex + 1)
 
-        iRefreshTela = ToInt32(txtRefresh.Text)
+        iRefreshTela = ToInt32(Val(txtRefresh.Text))
 
         flagAvaliacao = ckAvaliacao.Checked
 

@@ -88,6 +88,10 @@ Public Class TestesGuiche
         strServidor = "" : iGuiche = 0 : iRefreshTela = 0 : flagAlertaSenha = False : PortaRemota = 0 : strSenha = ""
         LeArqCfg()
         Assert.Equal(gravados, Valores())
+
+        f = MyProject.Forms.frmConfig : f.Show()
+        f.txtRefresh.Text = "" : f.btOk.PerformClick() ' tempo apagado grava 0
+        Assert.Equal(0, iRefreshTela)
     End Sub
 
     <Fact>
