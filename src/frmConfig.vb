@@ -40,7 +40,7 @@ Public Class frmConfig
 
         ' With nothing selected, SelectedIndex is -1, so this saves 0, which the load step leaves
         ' unselected.
-        iGuiche = CInt(cbGuiche.SelectedIndex + 1)
+        iGuiche = cbGuiche.SelectedIndex + 1
 
         iRefreshTela = ToInt32(Val(txtRefresh.Text))
 
