@@ -59,14 +59,8 @@ Public Class frmConfig
     End Sub
 
     Private Sub txtRefresh_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRefresh.KeyPress
-        Dim destino As Int16
-        Dim Key As Int16
-
-        Key = Asc(e.KeyChar)
-
         ' A zero from SoNumeros rejects the keystroke.
-        destino = SoNumeros(Key)
-        If destino = 0 Then
+        If SoNumeros(Asc(e.KeyChar)) = 0 Then
             e.Handled = True
         End If
     End Sub
